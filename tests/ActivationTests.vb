@@ -1,4 +1,3 @@
-Imports System.Xml.Linq
 Imports Sys_Optimizer_1._0
 
 Public Class ActivationTests

@@ -1,6 +1,3 @@
-Imports System.Collections.Generic
-Imports System.Linq
-
 ''' <summary>
 ''' MsgBox and ShowDialog are modal: while one runs, this Forms timer answers each modal window that
 ''' shows with its harmless button (OK, No or Finish, never Yes), or closes it where it has none,
