@@ -8,17 +8,13 @@ Public Class CheckOS
         ' lower ones.
         Select Case osVersion
             Case Is >= New Version("6.2.9200")
-                Dim windows8 As String = "8"
-                Return windows8
+                Return "8"
             Case Is >= New Version("6.1.7600")
-                Dim windows7 As String = "7"
-                Return windows7
+                Return "7"
             Case Is >= New Version("6.0")
-                Dim winvista As String = "vista"
-                Return winvista
+                Return "vista"
             Case Is >= New Version("5.1")
-                Dim winxp As String = "xp"
-                Return winxp
+                Return "xp"
             Case Else
                 Return Nothing
         End Select
